@@ -2,6 +2,23 @@
 
 Public Class FormTests
 
+    Private Const Address As String = "Update_WebReference_WS_DRAVADEX_QUANETIA"
+    Private Const ClosingMessage As String = "دانلود تمام شد.فایل های با رنگ قرمز دانلود نشده است و رنگ سبز با موفقیت دانلود شده است."
+
+    Shared Sub New()
+        'Mono's settings provider reads no config of the tests' AppDomain: hand it the address of src/app.config
+        Dim section As ClientSettingsSection = CType(ConfigurationManager.GetSection("applicationSettings/Update_QUANETIA.My.MySettings"), ClientSettingsSection)
+        My.MySettings.Default(Address) = section.Settings.Get(Address).Value.ValueXml.InnerText
+    End Sub
+
+    Private Shared Function OpenAndClick() As Frm_Main
+        Dim f As New Frm_Main
+        f.Show()
+        f.btn_Start.PerformClick()
+        Application.DoEvents()
+        Return f
+    End Function
+
     <Fact>
     Public Sub Opens_with_its_icon_and_the_start_button()
         Using f As New Frm_Main
@@ -11,6 +28,35 @@ Public Class FormTests
             Assert.NotNull(f.Icon)
             Assert.True(f.btn_Start.Enabled)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_click_lists_the_rows_marked_for_update()
+        Using f As Frm_Main = OpenAndClick()
+            Assert.Equal({"نام فایل", "مسیر دانلود", "فایلی که باید دانلود شود"}, f.dgv.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
+            Assert.Equal({"readme", "settings", "missing", "wrong password", "outside"}, f.dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
+            Assert.Equal(ClosingMessage, f.l_error.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Without_the_service_the_click_ends_with_an_empty_list()
+        Dim settings As My.MySettings = My.MySettings.Default
+        Dim configured As String = settings(Address)
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Dim port As Integer = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        settings(Address) = "http://127.0.0.1:" & port & "/webservice_dravadex/ws_dravadex_quanetia.asmx"
+        Try
+            Assert.False(Cls_UP.Connect)
+            Using f As Frm_Main = OpenAndClick()
+                Assert.Equal(0, f.dgv.Rows.Count)
+                Assert.Equal(ClosingMessage, f.l_error.Text)
+            End Using
+        Finally
+            settings(Address) = configured
+        End Try
     End Sub
 
 End Class

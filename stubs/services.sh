@@ -1,0 +1,16 @@
+# Sourced by start.sh and tests/run: builds the stand-ins of stubs/, starts them in the background on
+# 127.0.0.1 and stops them by their process ids when the sourcing script exits.
+stubs="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
+dotnet build "$stubs/DravadexService" -c Release
+dotnet "$stubs/DravadexService/bin/Release/net10.0/DravadexService.dll" &
+pids=$!
+trap 'kill $pids' EXIT
+wait_for_port() {
+    for i in $(seq 150); do
+        (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null && return 0
+        sleep 0.2
+    done
+    echo "nothing answers on 127.0.0.1:$1" >&2
+    return 1
+}
+wait_for_port 8080
