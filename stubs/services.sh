@@ -4,9 +4,12 @@ stubs="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
 dotnet build "$stubs/DravadexService" -c Release
 dotnet "$stubs/DravadexService/bin/Release/net10.0/DravadexService.dll" &
 pids=$!
-trap 'kill $pids' EXIT
+# npx runs http-server as its grandchild: start it in a session of its own and stop that whole group
+setsid npx --yes http-server@14.1.1 "$stubs/files" -a 127.0.0.1 -p 8081 --username updater --password secret &
+pids="$pids -$!"
+trap 'kill -- $pids' EXIT
 wait_for_port() {
-    for i in $(seq 150); do
+    for i in $(seq 300); do
         (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null && return 0
         sleep 0.2
     done
@@ -14,3 +17,4 @@ wait_for_port() {
     return 1
 }
 wait_for_port 8080
+wait_for_port 8081

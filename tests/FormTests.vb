@@ -5,6 +5,9 @@ Public Class FormTests
     Private Const Address As String = "Update_WebReference_WS_DRAVADEX_QUANETIA"
     Private Const ClosingMessage As String = "دانلود تمام شد.فایل های با رنگ قرمز دانلود نشده است و رنگ سبز با موفقیت دانلود شده است."
 
+    Private Shared ReadOnly ProgramFolder As String = AppDomain.CurrentDomain.BaseDirectory
+    Private Shared ReadOnly Served As String = Path.Combine(ProgramFolder, "..", "..", "..", "..", "stubs", "files")
+
     Shared Sub New()
         'Mono's settings provider reads no config of the tests' AppDomain: hand it the address of src/app.config
         Dim section As ClientSettingsSection = CType(ConfigurationManager.GetSection("applicationSettings/Update_QUANETIA.My.MySettings"), ClientSettingsSection)
@@ -37,6 +40,30 @@ Public Class FormTests
             Assert.Equal({"readme", "settings", "missing", "wrong password", "outside"}, f.dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
             Assert.Equal(ClosingMessage, f.l_error.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_click_closes_QUANETIA_and_downloads_the_listed_files()
+        Dim quanetia As String = Path.Combine(Path.GetTempPath(), "QUANETIA")
+        File.Copy("/bin/sleep", quanetia, True)
+        Dim running As Process = Process.Start(quanetia, "600")
+        For Each name As String In {"readme.txt", "settings.ini", "private.txt", "outside.txt", Path.Combine("..", "outside.txt")}
+            File.Delete(Path.Combine(ProgramFolder, name))
+        Next
+        Try
+            Using f As Frm_Main = OpenAndClick()
+                Assert.True(running.WaitForExit(5000))
+                Assert.Equal({Color.LightGreen, Color.LightGreen, Color.Red, Color.Red, Color.Red}, f.dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.DefaultCellStyle.BackColor))
+                For Each name As String In {"readme.txt", "settings.ini"}
+                    Assert.Equal(File.ReadAllBytes(Path.Combine(Served, name)), File.ReadAllBytes(Path.Combine(ProgramFolder, name)))
+                Next
+                For Each name As String In {"missing.txt", "private.txt", "outside.txt", Path.Combine("..", "outside.txt")}
+                    Assert.False(File.Exists(Path.Combine(ProgramFolder, name)), name)
+                Next
+            End Using
+        Finally
+            If Not running.HasExited Then running.Kill()
+        End Try
     End Sub
 
     <Fact>
