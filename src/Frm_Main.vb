@@ -124,7 +124,7 @@ Public Class Frm_Main
     Public Function UnZip(ByVal inputZip As String, ByVal outputFolder As String) As Boolean
         Dim FilesInZip As Object, newFolder As Object
         Try
-            Dim Shell As Object = Activator.CreateInstance(Type.GetTypeFromProgID("Shell.Application"))
+            Dim Shell As Object = CreateObject("Shell.Application")
             Directory.CreateDirectory(outputFolder)
             newFolder = Shell.NameSpace(outputFolder)
             FilesInZip = Shell.NameSpace(inputZip)

@@ -6,4 +6,6 @@ INSERT INTO T_DLLS VALUES ('settings', 'updater', 'secret', 'http://127.0.0.1:80
 INSERT INTO T_DLLS VALUES ('missing', 'updater', 'secret', 'http://127.0.0.1:8081/', 'missing.txt', 1);
 INSERT INTO T_DLLS VALUES ('wrong password', 'updater', 'wrong', 'http://127.0.0.1:8081/', 'private.txt', 1);
 INSERT INTO T_DLLS VALUES ('outside', 'updater', 'secret', 'http://127.0.0.1:8081/', '..\outside.txt', 1);
+INSERT INTO T_DLLS VALUES ('zip archive', 'updater', 'secret', 'http://127.0.0.1:8081/', 'update.zip', 1);
+INSERT INTO T_DLLS VALUES ('rar archive', 'updater', 'secret', 'http://127.0.0.1:8081/', 'update.rar', 1);
 INSERT INTO T_DLLS VALUES ('old', 'updater', 'secret', 'http://127.0.0.1:8081/', 'old.txt', 0);

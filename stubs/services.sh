@@ -2,6 +2,9 @@
 # 127.0.0.1 and stops them by their process ids when the sourcing script exits.
 stubs="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
 dotnet build "$stubs/DravadexService" -c Release
+dotnet build "$stubs/Rar" -c Release
+chmod +x "$stubs/Rar/bin/Release/net48/rar.exe"
+export PATH="$stubs/Rar/bin/Release/net48:$PATH"
 dotnet "$stubs/DravadexService/bin/Release/net10.0/DravadexService.dll" &
 pids=$!
 # npx runs http-server as its grandchild: start it in a session of its own and stop that whole group

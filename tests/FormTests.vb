@@ -12,6 +12,8 @@ Public Class FormTests
         'Mono's settings provider reads no config of the tests' AppDomain: hand it the address of src/app.config
         Dim section As ClientSettingsSection = CType(ConfigurationManager.GetSection("applicationSettings/Update_QUANETIA.My.MySettings"), ClientSettingsSection)
         My.MySettings.Default(Address) = section.Settings.Get(Address).Value.ValueXml.InnerText
+        'The program runs from its own folder, where rar e extracts
+        Environment.CurrentDirectory = ProgramFolder
     End Sub
 
     Private Shared Function OpenAndClick() As Frm_Main
@@ -37,7 +39,7 @@ Public Class FormTests
     Public Sub A_click_lists_the_rows_marked_for_update()
         Using f As Frm_Main = OpenAndClick()
             Assert.Equal({"نام فایل", "مسیر دانلود", "فایلی که باید دانلود شود"}, f.dgv.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.HeaderText))
-            Assert.Equal({"readme", "settings", "missing", "wrong password", "outside"}, f.dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
+            Assert.Equal({"readme", "settings", "missing", "wrong password", "outside", "zip archive", "rar archive"}, f.dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value.ToString))
             Assert.Equal(ClosingMessage, f.l_error.Text)
         End Using
     End Sub
@@ -53,7 +55,7 @@ Public Class FormTests
         Try
             Using f As Frm_Main = OpenAndClick()
                 Assert.True(running.WaitForExit(5000))
-                Assert.Equal({Color.LightGreen, Color.LightGreen, Color.Red, Color.Red, Color.Red}, f.dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.DefaultCellStyle.BackColor))
+                Assert.Equal({Color.LightGreen, Color.LightGreen, Color.Red, Color.Red, Color.Red, Color.LightGreen, Color.LightGreen}, f.dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.DefaultCellStyle.BackColor))
                 For Each name As String In {"readme.txt", "settings.ini"}
                     Assert.Equal(File.ReadAllBytes(Path.Combine(Served, name)), File.ReadAllBytes(Path.Combine(ProgramFolder, name)))
                 Next
@@ -64,6 +66,23 @@ Public Class FormTests
         Finally
             If Not running.HasExited Then running.Kill()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_click_unpacks_the_downloaded_zip_and_rar_into_the_program_folder()
+        Dim unpacked As New Dictionary(Of String, String) From {
+            {"zip_first.txt", "zip: first file"},
+            {Path.Combine("docs", "zip_guide.txt"), "zip: a file in a subfolder"},
+            {"rar_first.txt", "rar: first file"},
+            {"rar_second.txt", "rar: second file, from a folder of the archive"}}
+        For Each name As String In unpacked.Keys
+            File.Delete(Path.Combine(ProgramFolder, name))
+        Next
+        Using f As Frm_Main = OpenAndClick()
+            For Each file In unpacked
+                Assert.Equal(file.Value & vbLf, IO.File.ReadAllText(Path.Combine(ProgramFolder, file.Key)))
+            Next
+        End Using
     End Sub
 
     <Fact>
