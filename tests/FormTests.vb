@@ -79,8 +79,8 @@ Public Class FormTests
             File.Delete(Path.Combine(ProgramFolder, name))
         Next
         Using f As Frm_Main = OpenAndClick()
-            For Each file In unpacked
-                Assert.Equal(file.Value & vbLf, IO.File.ReadAllText(Path.Combine(ProgramFolder, file.Key)))
+            For Each entry As KeyValuePair(Of String, String) In unpacked
+                Assert.Equal(entry.Value & vbLf, File.ReadAllText(Path.Combine(ProgramFolder, entry.Key)))
             Next
         End Using
     End Sub
