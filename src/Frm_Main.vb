@@ -24,6 +24,7 @@ Public Class Frm_Main
         If Not Cls_UP.Connect Then
             l_error.Text = _LastMessage
             btn_Start.Enabled = False
+            Exit Sub
         Else
             Dim dt As DataTable = Cls_UP.Get_DataTable("select filename as [نام فایل], web_path as [مسیر دانلود], file2download as [فایلی که باید دانلود شود] from T_DLLS where chekupdate=1 ", False, Nothing, True)
             dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
@@ -47,8 +48,8 @@ Public Class Frm_Main
 
     Public Function ExtractFile(ByVal pFilename As String) As Boolean
         Try
-            Dim localFilename As String = Path.GetFileName(pFilename)
-            Shell("rar.exe e -o+ """ & localFilename.Replace("""", "") & """", AppWinStyle.NormalFocus, True)
+            Dim localFilename As String = pFilename
+            Shell("rar.exe e -o+ """ & localFilename.Replace("""", "") & """ """ & My.Application.Info.DirectoryPath & "\""", AppWinStyle.NormalFocus, True)
 
         Catch ex As Exception
             Return False
@@ -92,10 +93,10 @@ Public Class Frm_Main
                         End If
                         My.Computer.Network.DownloadFile(Url, Filename, web_user, web_pass, True, 100, True, FileIO.UICancelOption.ThrowException)
                         If System.IO.Path.GetExtension(Filename.ToLower) = ".rar" Then
-                            ExtractFile(Filename.ToLower)
+                            If Not ExtractFile(Filename.ToLower) Then Throw New IOException(Filename)
                         End If
                         If System.IO.Path.GetExtension(Filename.ToLower) = ".zip" Then
-                            UnZip(Filename.ToLower, My.Application.Info.DirectoryPath)
+                            If Not UnZip(Filename.ToLower, My.Application.Info.DirectoryPath) Then Throw New IOException(Filename)
 
                         End If
                         dgv.Rows(LineNumber).DefaultCellStyle.BackColor = Color.LightGreen
@@ -106,7 +107,7 @@ Public Class Frm_Main
                 LineNumber += 1
             Next
         Catch ex As Exception
-            dgv.Rows(LineNumber).DefaultCellStyle.BackColor = Color.Red
+            If LineNumber < dgv.Rows.Count Then dgv.Rows(LineNumber).DefaultCellStyle.BackColor = Color.Red
             MessageBox.Show("دانلود قطع شد" & vbCr & ex.Message, "Aborted", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             Return False
         End Try

@@ -12,9 +12,13 @@ Public Class FormTests
         'Mono's settings provider reads no config of the tests' AppDomain: hand it the address of src/app.config
         Dim section As ClientSettingsSection = CType(ConfigurationManager.GetSection("applicationSettings/Update_QUANETIA.My.MySettings"), ClientSettingsSection)
         My.MySettings.Default(Address) = section.Settings.Get(Address).Value.ValueXml.InnerText
-        'The program runs from its own folder, where rar e extracts
-        Environment.CurrentDirectory = ProgramFolder
     End Sub
+
+    Private Shared Function StartQUANETIA() As Process
+        Dim quanetia As String = Path.Combine(Path.GetTempPath(), "QUANETIA")
+        File.Copy("/bin/sleep", quanetia, True)
+        Return Process.Start(quanetia, "600")
+    End Function
 
     Private Shared Function OpenAndClick() As Frm_Main
         Dim f As New Frm_Main
@@ -46,9 +50,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub A_click_closes_QUANETIA_and_downloads_the_listed_files()
-        Dim quanetia As String = Path.Combine(Path.GetTempPath(), "QUANETIA")
-        File.Copy("/bin/sleep", quanetia, True)
-        Dim running As Process = Process.Start(quanetia, "600")
+        Dim running As Process = StartQUANETIA()
         For Each name As String In {"readme.txt", "settings.ini", "private.txt", "outside.txt", Path.Combine("..", "outside.txt")}
             File.Delete(Path.Combine(ProgramFolder, name))
         Next
@@ -78,6 +80,8 @@ Public Class FormTests
         For Each name As String In unpacked.Keys
             File.Delete(Path.Combine(ProgramFolder, name))
         Next
+        'Started from another folder, the program still unpacks into its own
+        Environment.CurrentDirectory = Path.GetTempPath()
         Using f As Frm_Main = OpenAndClick()
             For Each entry As KeyValuePair(Of String, String) In unpacked
                 Assert.Equal(entry.Value & vbLf, File.ReadAllText(Path.Combine(ProgramFolder, entry.Key)))
@@ -86,7 +90,39 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Without_the_service_the_click_ends_with_an_empty_list()
+    Public Sub Without_rar_the_rar_row_turns_red()
+        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", String.Join(":", searchPath.Split(":"c).Where(Function(d) Not File.Exists(Path.Combine(d, "rar.exe")))))
+        Try
+            Using f As Frm_Main = OpenAndClick()
+                Assert.Equal(Color.LightGreen, f.dgv.Rows(5).DefaultCellStyle.BackColor)
+                Assert.Equal(Color.Red, f.dgv.Rows(6).DefaultCellStyle.BackColor)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub An_update_that_breaks_off_on_an_empty_list_says_so()
+        Using f As New Frm_Main, closer As New Timer With {.Interval = 100}
+            Dim shown As String = Nothing
+            AddHandler closer.Tick, Sub()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Text = "Aborted").ToList
+                                            shown = box.Text
+                                            box.Close()
+                                        Next
+                                    End Sub
+            f.Show()
+            closer.Start()
+            Assert.True(Cls_UP.Connect)
+            Assert.False(f.DoUpdate())
+            Assert.Equal("Aborted", shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Without_the_service_the_click_stops_before_closing_QUANETIA()
         Dim settings As My.MySettings = My.MySettings.Default
         Dim configured As String = settings(Address)
         Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -94,14 +130,18 @@ Public Class FormTests
         Dim port As Integer = CType(free.LocalEndpoint, Net.IPEndPoint).Port
         free.Stop()
         settings(Address) = "http://127.0.0.1:" & port & "/webservice_dravadex/ws_dravadex_quanetia.asmx"
+        Dim running As Process = StartQUANETIA()
         Try
             Assert.False(Cls_UP.Connect)
             Using f As Frm_Main = OpenAndClick()
+                Assert.False(running.WaitForExit(1000))
                 Assert.Equal(0, f.dgv.Rows.Count)
-                Assert.Equal(ClosingMessage, f.l_error.Text)
+                Assert.NotEqual(ClosingMessage, f.l_error.Text)
+                Assert.False(f.btn_Start.Enabled)
             End Using
         Finally
             settings(Address) = configured
+            If Not running.HasExited Then running.Kill()
         End Try
     End Sub
 

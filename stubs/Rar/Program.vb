@@ -1,5 +1,5 @@
-' Stand-in for WinRAR's console program rar.exe, which cannot be had here: "rar e -o+ <archive>" extracts
-' every file of the archive into the current folder, without the archive's folders, overwriting.
+' Stand-in for WinRAR's console program rar.exe, which cannot be had here: "rar e -o+ <archive> <folder>\"
+' extracts every file of the archive into the folder, without the archive's folders, overwriting.
 ' The RAR reading is the package SharpCompress's.
 Imports System.IO
 Imports SharpCompress.Archives
@@ -9,22 +9,35 @@ Imports SharpCompress.Common
 Module Program
 
     Function Main(ByVal args As String()) As Integer
-        If args.Length <> 3 OrElse args(0) <> "e" OrElse args(1) <> "-o+" Then
-            Console.Error.WriteLine("usage: rar e -o+ <archive>")
+        If args.Length <> 4 OrElse args(0) <> "e" OrElse args(1) <> "-o+" OrElse Not args(3).EndsWith("\") Then
+            Console.Error.WriteLine("usage: rar e -o+ <archive> <folder>\")
             Return 1
         End If
-        'Windows finds a file whatever its case: so does this
-        Dim archivePath As String = Directory.GetFiles(".").FirstOrDefault(Function(f) String.Equals(Path.GetFileName(f), args(2), StringComparison.OrdinalIgnoreCase))
-        If archivePath Is Nothing Then
+        Dim archivePath As String = FindIgnoringCase(args(2))
+        If Not File.Exists(archivePath) Then
             Console.Error.WriteLine("Cannot open " & args(2))
             Return 1
         End If
         Using archive As RarArchive = RarArchive.Open(archivePath)
             For Each entry As RarArchiveEntry In archive.Entries.Where(Function(e) Not e.IsDirectory)
-                entry.WriteToDirectory(".", New ExtractionOptions With {.ExtractFullPath = False, .Overwrite = True})
+                entry.WriteToDirectory(FindIgnoringCase(args(3).TrimEnd("\"c)), New ExtractionOptions With {.ExtractFullPath = False, .Overwrite = True})
             Next
         End Using
         Return 0
+    End Function
+
+    'Windows opens a path with "\" and whatever its case: find each part of it ignoring case
+    Private Function FindIgnoringCase(ByVal windowsPath As String) As String
+        Dim full As String = Path.GetFullPath(windowsPath.Replace("\"c, Path.DirectorySeparatorChar))
+        Dim found As String = Path.GetPathRoot(full)
+        For Each part As String In full.Substring(found.Length).Split(Path.DirectorySeparatorChar)
+            Dim parent As String = found
+            found = Path.Combine(parent, part)
+            If Directory.Exists(parent) Then
+                found = If(Directory.EnumerateFileSystemEntries(parent).FirstOrDefault(Function(e) String.Equals(Path.GetFileName(e), part, StringComparison.OrdinalIgnoreCase)), found)
+            End If
+        Next
+        Return found
     End Function
 
 End Module
