@@ -12,20 +12,6 @@ Public Class ShellApplication
         Return New Folder(FindIgnoringCase(CStr(folderPath)))
     End Function
 
-    'Windows opens a path whatever its case: find each part of it ignoring case
-    Private Shared Function FindIgnoringCase(ByVal folderPath As String) As String
-        Dim full As String = Path.GetFullPath(folderPath)
-        Dim found As String = Path.GetPathRoot(full)
-        For Each part As String In full.Substring(found.Length).Split(Path.DirectorySeparatorChar)
-            Dim parent As String = found
-            found = Path.Combine(parent, part)
-            If Directory.Exists(parent) Then
-                found = If(Directory.EnumerateFileSystemEntries(parent).FirstOrDefault(Function(e) String.Equals(Path.GetFileName(e), part, StringComparison.OrdinalIgnoreCase)), found)
-            End If
-        Next
-        Return found
-    End Function
-
 End Class
 
 Public Class Folder
