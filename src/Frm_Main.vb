@@ -48,8 +48,7 @@ Public Class Frm_Main
 
     Public Function ExtractFile(ByVal pFilename As String) As Boolean
         Try
-            Dim localFilename As String = pFilename
-            Shell("rar.exe e -o+ """ & localFilename.Replace("""", "") & """ """ & My.Application.Info.DirectoryPath & "\""", AppWinStyle.NormalFocus, True)
+            Shell("rar.exe e -o+ """ & pFilename.Replace("""", "") & """ """ & My.Application.Info.DirectoryPath & "\""", AppWinStyle.NormalFocus, True)
 
         Catch ex As Exception
             Return False
@@ -85,7 +84,6 @@ Public Class Frm_Main
                     End Try
 
                     Filename = Path & "\" & dt.Rows(i)("file2download").ToString()
-                    Dim NewFile As String = Path & "\" & dt.Rows(i)("file2download").ToString()
                     l_error.Text = "Downloading : " & Filename
                     Try
                         If Not IsInsideFolder(Filename, Path) Then
